@@ -35,8 +35,8 @@ Public Class DeviceStateChangeEventArgs
         SessionSts = CType(sessts, SessionState)
         DeviceSts = CType(devsts, DeviceStatus)
         ' Manufacturer status bytes are passed through unchanged, with no enum applied.
-        Mfg1Sts = mfg1sts
-        Mfg2Sts = mfg2sts
+        Me.Mfg1Sts = mfg1sts
+        Me.Mfg2Sts = mfg2sts
     End Sub
 
 End Class
