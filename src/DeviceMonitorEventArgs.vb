@@ -7,7 +7,7 @@ Public Class DeviceMonitorEventArgs
     ''' <summary>
     ''' Only this library can create these, and handlers get a read-only device string.
     ''' </summary>
-    Friend Sub New(ByVal s As String)
-        device = s
+    Friend Sub New(ByVal device As String)
+        Me.device = device
     End Sub
 End Class
